@@ -1,0 +1,65 @@
+Partial Class frmDreiecke
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblRU As System.Windows.Forms.Label
+    Friend WithEvents txtRU As System.Windows.Forms.TextBox
+    Friend WithEvents lbl13 As System.Windows.Forms.Label
+    Friend WithEvents lblFA As System.Windows.Forms.Label
+    Friend WithEvents txtFA As System.Windows.Forms.TextBox
+    Friend WithEvents lbl12 As System.Windows.Forms.Label
+    Friend WithEvents lblUU As System.Windows.Forms.Label
+    Friend WithEvents txtUU As System.Windows.Forms.TextBox
+    Friend WithEvents lbl11 As System.Windows.Forms.Label
+    Friend WithEvents lblHC As System.Windows.Forms.Label
+    Friend WithEvents txtHC As System.Windows.Forms.TextBox
+    Friend WithEvents lbl10 As System.Windows.Forms.Label
+    Friend WithEvents lblHB As System.Windows.Forms.Label
+    Friend WithEvents txtHB As System.Windows.Forms.TextBox
+    Friend WithEvents lbl9 As System.Windows.Forms.Label
+    Friend WithEvents lblHA As System.Windows.Forms.Label
+    Friend WithEvents txtHA As System.Windows.Forms.TextBox
+    Friend WithEvents lbl8 As System.Windows.Forms.Label
+    Friend WithEvents lblWC As System.Windows.Forms.Label
+    Friend WithEvents txtWC As System.Windows.Forms.TextBox
+    Friend WithEvents cbWC As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl7 As System.Windows.Forms.Label
+    Friend WithEvents lblWB As System.Windows.Forms.Label
+    Friend WithEvents txtWB As System.Windows.Forms.TextBox
+    Friend WithEvents cbWB As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl6 As System.Windows.Forms.Label
+    Friend WithEvents lblWA As System.Windows.Forms.Label
+    Friend WithEvents txtWA As System.Windows.Forms.TextBox
+    Friend WithEvents cbWA As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl5 As System.Windows.Forms.Label
+    Friend WithEvents lbl8a As System.Windows.Forms.Label
+    Friend WithEvents lblSc As System.Windows.Forms.Label
+    Friend WithEvents txtSC As System.Windows.Forms.TextBox
+    Friend WithEvents cbSC As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl4 As System.Windows.Forms.Label
+    Friend WithEvents lblSb As System.Windows.Forms.Label
+    Friend WithEvents txtSB As System.Windows.Forms.TextBox
+    Friend WithEvents cbSB As System.Windows.Forms.CheckBox
+    Friend WithEvents lbl3 As System.Windows.Forms.Label
+    Friend WithEvents lblSa As System.Windows.Forms.Label
+    Friend WithEvents txtSA As System.Windows.Forms.TextBox
+    Friend WithEvents cbSA As System.Windows.Forms.CheckBox
+    Friend WithEvents lblZaehler As System.Windows.Forms.Label
+    Friend WithEvents lbl2 As System.Windows.Forms.Label
+    Friend WithEvents lbl1 As System.Windows.Forms.Label
+    Friend WithEvents lblBG As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl7a As System.Windows.Forms.Label
+    Friend WithEvents lbl6a As System.Windows.Forms.Label
+    Friend WithEvents lbl5a As System.Windows.Forms.Label
+    Friend WithEvents lblA As System.Windows.Forms.Label
+    Friend WithEvents lblB As System.Windows.Forms.Label
+    Friend WithEvents lblC As System.Windows.Forms.Label
+    Friend WithEvents btSchriftfarbe As System.Windows.Forms.Button
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents btNormal As System.Windows.Forms.Button
+    Friend WithEvents lblNewColor As System.Windows.Forms.Label
+    Friend WithEvents Timer As System.Windows.Forms.Timer
+    Friend WithEvents btMinus As System.Windows.Forms.Button
+    Friend WithEvents btPlus As System.Windows.Forms.Button
+    Friend WithEvents btRechts As System.Windows.Forms.Button
+
+End Class
