@@ -887,7 +887,7 @@ Partial Public Class frmColor
 	''' <summary>
 	''' Runs when the form loads and prepares the preview. colNew is not touched here.
 	''' </summary>
-	Private Sub frmColor_Load( eventSender As Object,  eventArgs As EventArgs)
+	Private Sub frmColor_Load( eventSender As Object,  eventArgs As EventArgs) Handles MyBase.Load
         ' Seeds the preview with the main window's background, so until a swatch is clicked this
         ' is the colour OK would apply.
         lblNew.BackColor = frmDreiecke.BackColor

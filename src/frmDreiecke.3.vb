@@ -429,6 +429,7 @@ Jump:
 		lblA.Visible = False
 		lblB.Visible = False
 		lblC.Visible = False
+		lblBG.Image = Nothing
 		Refresh()
 	End Sub
 

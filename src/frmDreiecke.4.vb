@@ -21,7 +21,7 @@ Partial Public Class frmDreiecke
 
         'Bedingungen für Fehlermeldungen
         If (cbSA.Checked = True And txtSA.Text = "") Or (cbSB.Checked = True And txtSB.Text = "") Or (cbSC.Checked = True And txtSC.Text = "") _
-            Or (cbWA.Checked = True And txtWA.Text = "") Or (cbWB.Checked = True And txtWB.Text = "") Or (cbWB.Checked = True And txtWB.Text = "") Then
+            Or (cbWA.Checked = True And txtWA.Text = "") Or (cbWB.Checked = True And txtWB.Text = "") Or (cbWC.Checked = True And txtWC.Text = "") Then
             MsgBox("Keines der 3 mit Häkchen versehenen Eingabefelder darf leer sein!", MsgBoxStyle.Exclamation, "Fehler")
             Exit Sub
         End If
@@ -283,7 +283,7 @@ Err1:
         End If
 
     End Sub
-    Private Sub btLinks_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btLinks_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btLinks.Click
 
         ' The current box text is read first, so a value typed by hand is the starting point. The
         ' ±400 limit is checked before the 25-step, so the box can end up past ±400.
@@ -311,7 +311,7 @@ Err1:
         End If
 
     End Sub
-    Private Sub btOben_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btOben_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btOben.Click
 
         ShiftY = txtShiftY.Text
 
@@ -324,7 +324,7 @@ Err1:
         End If
 
     End Sub
-    Private Sub btUnten_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btUnten_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btUnten.Click
 
         ShiftY = txtShiftY.Text
 
@@ -365,6 +365,10 @@ Err1:
         On Error GoTo Err1
 
         Varianten_Zuruecksetzen()
+
+        ' Double arithmetic raises no error for sides that form no triangle, so they go to Err1
+        ' before anything is computed.
+        If dSA + dSB <= dSC Or dSA + dSC <= dSB Or dSB + dSC <= dSA Then GoTo Err1
 
         Dim dc, dD As Double, dU, dV As Double
 

@@ -37,9 +37,9 @@ Partial Public Class frmDreiecke
 		
 		' Initialize the drawing area
         Dim g2 As System.Drawing.Graphics
-                ' CreateGraphics paints straight onto lblBG without keeping the image, so the next
-                ' repaint of the label erases it.
-                g2 = lblBG.CreateGraphics
+                ' Draws into a new bitmap that lblBG shows, so the label's repaints keep the drawing.
+                lblBG.Image = New Bitmap(lblBG.Width, lblBG.Height)
+                g2 = Graphics.FromImage(lblBG.Image)
                 ' A single pen serves every element. Each element sets its own width and colour
                 ' before drawing.
                 Dim p As New Pen(lblBG.BackColor)
