@@ -20,7 +20,7 @@ Public Class DreieckTests
         Assert.Equal(Color.Tan.ToArgb(), f.txtWHB.BackColor.ToArgb())
         Assert.Equal(Color.Peru.ToArgb(), f.txtSHC.BackColor.ToArgb())
         Assert.Equal(Color.Sienna.ToArgb(), f.cbMSC.BackColor.ToArgb())
-        Hauptfenster()
+        Hauptfenster() ' closes the window and removes the Dreiecke.ini it writes
     End Sub
 
     <Fact>
@@ -217,7 +217,7 @@ Public Class DreieckTests
         f = frmDreiecke.My.MyProject.Forms.frmDreiecke
         f.Show()
         Assert.Equal(Color.Blue.ToArgb(), f.txtSB.BackColor.ToArgb())
-        Hauptfenster()
+        Hauptfenster() ' closes the window and removes the Dreiecke.ini it writes
     End Sub
 
     <Fact>
