@@ -2,21 +2,6 @@
 Partial Class frmHelpDreieck
     Inherits System.Windows.Forms.Form
 
-    'Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        Try
-            If disposing AndAlso components IsNot Nothing Then
-                components.Dispose()
-            End If
-        Finally
-            MyBase.Dispose(disposing)
-        End Try
-    End Sub
-
-    'Wird vom Windows Form-Designer benötigt.
-    Private components As System.ComponentModel.IContainer
-
     Friend WithEvents txtHilfe As System.Windows.Forms.TextBox
 
     <System.Diagnostics.DebuggerStepThrough()> _
