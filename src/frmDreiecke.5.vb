@@ -46,12 +46,13 @@ ERROR_REACTION:
         On Error GoTo ERROR_REACTION
         Dim res As Integer
 
-        ' Only A + B is checked. dWC and all radian fields must already be set by the caller,
-        ' because they are only read here.
+        ' A + B is checked, and the third angle the caller wrote must be above 0. dWC and all
+        ' radian fields must already be set by the caller, because they are only read here.
         If dWA + dWB >= 180.0# Then
             res = MsgBox("Die Winkelsumme A + B >=180°." & vbCrLf & "Das ergibt kein Dreieck.", MsgBoxStyle.Exclamation, "Fehler")
             Exit Sub
         End If
+        If dWA <= 0 Or dWB <= 0 Or dWC <= 0 Then GoTo ERROR_REACTION
 
 
         Varianten_Zuruecksetzen()
@@ -74,6 +75,7 @@ ERROR_REACTION:
             res = MsgBox("Die Winkelsumme A + C >=180°." & vbCrLf & "Das ergibt kein Dreieck.", MsgBoxStyle.Exclamation, "Fehler")
             Exit Sub
         End If
+        If dWA <= 0 Or dWB <= 0 Or dWC <= 0 Then GoTo ERROR_REACTION
 
         Varianten_Zuruecksetzen()
         ' Law of sines with b as the known side.
@@ -94,6 +96,7 @@ ERROR_REACTION:
             res = MsgBox("Die Winkelsumme B + C >=180°." & vbCrLf & "Das ergibt kein Dreieck.", MsgBoxStyle.Exclamation, "Fehler")
             Exit Sub
         End If
+        If dWA <= 0 Or dWB <= 0 Or dWC <= 0 Then GoTo ERROR_REACTION
 
         Varianten_Zuruecksetzen()
         ' Law of sines with a as the known side.

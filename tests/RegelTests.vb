@@ -22,9 +22,9 @@ Public Class RegelTests
         Next
         Assert.Equal(Chr(0), Taste(f.txtHA, "5"c))
         Assert.Equal(Chr(0), Taste(f.txtFA, "5"c))
-        f.txtShiftX.Text = "12"
+        Meldungen(Sub() f.txtShiftX.Text = "12")
         Assert.Equal("-"c, Taste(f.txtShiftX, "-"c))
-        f.txtShiftX.Text = "-12"
+        Meldungen(Sub() f.txtShiftX.Text = "-12")
         Assert.Equal(Chr(0), Taste(f.txtShiftX, "-"c))
         Assert.Equal(Chr(0), Taste(f.txtShiftX, ","c))
         Assert.Equal("7"c, Taste(f.txtShiftX, "7"c))
@@ -79,6 +79,9 @@ Public Class RegelTests
     Public Sub WinkelsummeAb180BeiSeiteUndZweiWinkeln()
         Dim f = Hauptfenster()
         Assert.Contains("Die Winkelsumme A + B >=180°", Starte(f, "α", "100", "β", "80", "c", "5").Single())
+        Assert.Equal("", f.txtSA.Text)
+        f = Hauptfenster()
+        Assert.Contains("Dieses Gebilde ergibt kein Dreieck.", Starte(f, "α", "100", "γ", "90", "c", "5").Single())
         Assert.Equal("", f.txtSA.Text)
     End Sub
 
