@@ -259,9 +259,13 @@ Partial Public Class frmDreiecke
 #Region "Textboxen"
     Private Sub txtShiftX_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtShiftX.TextChanged
         If txtShiftX.Text = "" Or txtShiftX.Text = "0" Or txtShiftX.Text = "-" Or txtShiftX.Text = "-0" Then Exit Sub
+        btClear_Click(sender, e)
+        btStart_Click(sender, e)
     End Sub
     Private Sub txtShiftY_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtShiftY.TextChanged
         If txtShiftY.Text = "" Or txtShiftY.Text = "0" Or txtShiftY.Text = "-" Or txtShiftY.Text = "-0" Then Exit Sub
+        btClear_Click(sender, e)
+        btStart_Click(sender, e)
     End Sub
 #End Region
 End Class

@@ -136,6 +136,9 @@ Public Class DreieckTests
         Dim umkreis = Bildpunkte(f)
         Ausloesen(f.cbShift, "OnClick")
         Assert.NotEqual(umkreis, Bildpunkte(f))
+        Dim vorher = Bildpunkte(f)
+        f.txtShiftX.Text = "-100"
+        Assert.NotEqual(vorher, Bildpunkte(f))
     End Sub
 
     <Fact>
