@@ -262,7 +262,7 @@ Partial Public Class frmDreiecke
                     sx1 = xxx + x11 + lx - aa + ShiftX - d
                     sy1 = ssy - xw + d * Math.Tan((90 - dWB) * dPI / 180) + ShiftY
                     sx2 = (xxx + x11 + lx - aa) + ShiftX - d - 1
-                    sy2 = ssy - xw + (d - 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY
+                    sy2 = ssy - xw + (d + 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY
                     g2.DrawLine(p, sx1, sy1, sx2, sy2)
                 Next d
 			End If
@@ -285,7 +285,7 @@ Partial Public Class frmDreiecke
                     sx1 = xxx + x11 - aa + ShiftX - d
                     sy1 = ssy - xw + d * Math.Tan((dWA - 90) * dPI / 180) + ShiftY
                     sx2 = xxx + x11 - aa + ShiftX - d - 1
-                    sy2 = ssy - xw + (d - 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY
+                    sy2 = ssy - xw + (d + 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY
                     g2.DrawLine(p, sx1, sy1, sx2, sy2)
                 Next d
 			End If
@@ -549,9 +549,9 @@ Partial Public Class frmDreiecke
                 g2.DrawLine(p, sx1, sy1, sx2, sy2)
 			End If
 			
-			If cbMSA.Checked Then
+			If cbMSB.Checked Then
                 p.Width = 2
-                p.Color = cbMSA.BackColor
+                p.Color = cbMSB.BackColor
                 xw2 = 0.5 * dSB * Math.Cos(((dWA)) * dPI / 180)
                 aa = xw2 * Zoom
                 yw2 = 0.5 * dSB * Math.Sin(((dWA)) * dPI / 180)
@@ -567,30 +567,30 @@ Partial Public Class frmDreiecke
                     sx1 = xxx + aa + ShiftX - d
                     sy1 = ssy - xw + d * Math.Tan((dWA - 90) * dPI / 180) + ShiftY
                     sx2 = xxx + aa + ShiftX - d - 1
-                    sy2 = ssy - xw + (d - 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY
+                    sy2 = ssy - xw + (d + 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY
                     g2.DrawLine(p, sx1, sy1, sx2, sy2)
                 Next d
 
 			End If
-			If cbMSB.Checked Then
+			If cbMSA.Checked Then
                 p.Width = 2
-                p.Color = cbMSB.BackColor
-                xw2 = 0.5 * dSA / Math.Cos(((180 - dWB)) * dPI / 180)
+                p.Color = cbMSA.BackColor
+                xw2 = 0.5 * dSA * Math.Cos(((180 - dWB)) * dPI / 180)
                 aa = xw2 * Zoom
-                yw2 = 0.5 * dSA / Math.Sin(((180 - dWB)) * dPI / 180)
+                yw2 = 0.5 * dSA * Math.Sin(((180 - dWB)) * dPI / 180)
                 xw = yw2 * Zoom
                 For d = 0 To w - (xxx + lx - aa) - 1
-                    sx1 = xxx + lx + ShiftX + d
+                    sx1 = xxx + lx + aa + ShiftX + d
                     sy1 = ssy - xw + d * Math.Tan((dWB - 90) * dPI / 180) + ShiftY
-                    sx2 = (xxx + lx + ShiftX + d + 1)
+                    sx2 = (xxx + lx + aa + ShiftX + d + 1)
                     sy2 = (ssy - xw + ((d + 1) * Math.Tan((dWB - 90) * dPI / 180)) + ShiftY)
                     g2.DrawLine(p, sx1, sy1, sx2, sy2)
                 Next d
                 For d = 0 To xxx + lx + aa - 1
-                    sx1 = xxx + lx + ShiftX - d
+                    sx1 = xxx + lx + aa + ShiftX - d
                     sy1 = ssy - xw + d * Math.Tan((90 - dWB) * dPI / 180) + ShiftY
-                    sx2 = xxx + lx + ShiftX - d - 1
-                    sy2 = ssy - xw + (d - 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY
+                    sx2 = xxx + lx + aa + ShiftX - d - 1
+                    sy2 = ssy - xw + (d + 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY
                     g2.DrawLine(p, sx1, sy1, sx2, sy2)
                 Next d
 
@@ -682,10 +682,10 @@ Partial Public Class frmDreiecke
 			x1 = dSC
 			x2 = w * (3.5) / (8 * dSC)
 			y2 = h * (3.5) / (8 * (dHC))
-			' In this layout the larger of the two factors is kept, over 3.5/8 of each dimension.
-			' Example: w = 800 and dSC = 10 give x2 = 35; h = 600 and dHC = 5 give y2 = 52.5, so
-			' Zoom = 52.5.
-			If x2 <= y2 Then Zoom = y2 Else Zoom = x2
+			' In this layout the smaller of the two factors is kept, over 3.5/8 of each dimension, so
+			' both fit. Example: w = 800 and dSC = 10 give x2 = 35; h = 600 and dHC = 5 give y2 =
+			' 52.5, so Zoom = 35.
+			If x2 <= y2 Then Zoom = x2 Else Zoom = y2
 			Zoom = Zoom * dZoom
 			ly = dHC * Zoom
 			lx = dSC * Zoom
@@ -845,7 +845,7 @@ Partial Public Class frmDreiecke
                     sx1 = xxx + x11 + lx - aa + ShiftX - d
                     sy1 = ssy - xw + d * Math.Tan((90 - dWB) * dPI / 180) + ShiftY
                     sx2 = xxx + x11 + lx - aa + ShiftX - d - 1
-                    sy2 = ssy - xw + (d - 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY
+                    sy2 = ssy - xw + (d + 1) * Math.Tan((90 - dWB) * dPI / 180) + ShiftY
                     g2.DrawLine(p, sx1, sy1, sx2, sy2)
                 Next d
 
@@ -868,7 +868,7 @@ Partial Public Class frmDreiecke
                     sx1 = xxx + x11 - aa - d + ShiftX
                     sy1 = ssy - xw + d * Math.Tan((dWA - 90) * dPI / 180) + ShiftY
                     sx2 = xxx + x11 - aa - d - 1 + ShiftX
-                    sy2 = ssy - xw + (d - 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY
+                    sy2 = ssy - xw + (d + 1) * Math.Tan((dWA - 90) * dPI / 180) + ShiftY
                     g2.DrawLine(p, sx1, sy1, sx2, sy2)
                 Next d
 			End If

@@ -37,6 +37,10 @@ Public Class DreieckTests
         Assert.Contains(f.txtSB.BackColor.ToArgb(), punkte)
         Assert.Contains(f.txtSC.BackColor.ToArgb(), punkte)
         Assert.True(f.lblA.Visible And f.lblB.Visible And f.lblC.Visible)
+        ' A flat triangle fits into the drawing as well.
+        f = Hauptfenster()
+        Starte(f, "a", "10", "b", "10", "c", "19")
+        Assert.True(f.lblA.Visible And f.lblB.Visible And f.lblC.Visible)
     End Sub
 
     <Theory>

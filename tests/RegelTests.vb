@@ -1,6 +1,6 @@
 ''' <summary>
-''' The rules the jobs rest on: the key filter, the tick counter, the angle warning and the
-''' checks of Start.
+''' The rules the jobs rest on: the key filter, the tick counter, the angle warning, the
+''' checks of Start and the perpendicular bisectors of each drawing layout.
 ''' </summary>
 Public Class RegelTests
 
@@ -84,5 +84,46 @@ Public Class RegelTests
         Assert.Contains("Dieses Gebilde ergibt kein Dreieck.", Starte(f, "α", "100", "γ", "90", "c", "5").Single())
         Assert.Equal("", f.txtSA.Text)
     End Sub
+
+    <Theory>
+    <InlineData("8", "4", "5")>
+    <InlineData("4", "8", "5")>
+    <InlineData("3", "4", "5")>
+    Public Sub MittelsenkrechtenInJederLage(a As String, b As String, c As String)
+        ' Obtuse at A, obtuse at B, and neither: each layout draws its own lines.
+        Dim f = Hauptfenster()
+        Starte(f, "a", a, "b", b, "c", c)
+        Dim ohne = Bildpunkte(f)
+        Dim breite = f.lblBG.Image.Width
+        For Each paar In {Tuple.Create(f.txtSA, f.cbMSA), Tuple.Create(f.txtSB, f.cbMSB), Tuple.Create(f.txtSC, f.cbMSC)}
+            Dim seite = Lage(Enumerable.Range(0, ohne.Length).Where(Function(i) ohne(i) = paar.Item1.BackColor.ToArgb()), breite)
+            Ausloesen(paar.Item2, "OnClick")
+            Dim mit = Bildpunkte(f)
+            Dim punkte = Enumerable.Range(0, mit.Length).Where(Function(i) mit(i) <> ohne(i)).ToList()
+            Dim linie = Lage(punkte, breite)
+            ' Straight, at right angles to the side, and through the side's midpoint.
+            Assert.True(punkte.Max(Function(i) Abstand(i Mod breite, i \ breite, linie)) < 1.25, paar.Item2.Name)
+            Assert.True(Math.Abs(Math.Cos(linie(2) - seite(2))) < 0.02, paar.Item2.Name)
+            Assert.True(Abstand(seite(0), seite(1), linie) < 3, paar.Item2.Name)
+            Ausloesen(paar.Item2, "OnClick")
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The centre x, y and the direction (radians) of the pixels at these indices of a drawing.
+    ''' </summary>
+    Private Function Lage(punkte As IEnumerable(Of Integer), breite As Integer) As Double()
+        Dim mx = punkte.Average(Function(i) i Mod breite), my = punkte.Average(Function(i) i \ breite)
+        Dim sxx = punkte.Sum(Function(i) (i Mod breite - mx) ^ 2), syy = punkte.Sum(Function(i) (i \ breite - my) ^ 2)
+        Dim sxy = punkte.Sum(Function(i) (i Mod breite - mx) * (i \ breite - my))
+        Return {mx, my, Math.Atan2(2 * sxy, sxx - syy) / 2}
+    End Function
+
+    ''' <summary>
+    ''' The distance of the point x, y from the line through the centre in the direction of Lage.
+    ''' </summary>
+    Private Function Abstand(x As Double, y As Double, lage As Double()) As Double
+        Return Math.Abs((y - lage(1)) * Math.Cos(lage(2)) - (x - lage(0)) * Math.Sin(lage(2)))
+    End Function
 
 End Class
