@@ -864,7 +864,7 @@ Partial Public Class frmColor
 			Case 17
 				' Same pattern as code 16: a warning only, and the vertex text colour is set right
 				' after it whatever the reply.
-				If lblNew.BackColor = frmDreiecke.lblBG.ForeColor Then a = MsgBox("Die neue Schriftfarbe der Eckpunkte ist" & vbNewLine & "gleich der Hintergrundfarbe der Zeichenfläche!",MsgBoxStyle.Critical, "Fehler")
+				If lblNew.BackColor = frmDreiecke.lblBG.BackColor Then a = MsgBox("Die neue Schriftfarbe der Eckpunkte ist" & vbNewLine & "gleich der Hintergrundfarbe der Zeichenfläche!",MsgBoxStyle.Critical, "Fehler")
 				' Only the ForeColor of the vertex labels changes here. Their BackColor stays tied
 				' to the drawing area by code 16.
 				frmDreiecke.lblA.ForeColor = lblNew.BackColor

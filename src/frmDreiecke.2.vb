@@ -627,7 +627,7 @@ Fehler:
                     e.KeyChar = e.KeyChar : Exit Sub
                 End If
             Else
-                If Limit = 1 And Len(eIn) > 1 Then e.KeyChar = Chr(0) : txtSA.Text = Mid(eIn, Limit + 1, Len(eIn - Limit))
+                If Limit = 1 And Len(eIn) > 1 Then e.KeyChar = Chr(0) : txtSA.Text = Mid(eIn, Limit + 1, Len(eIn) - Limit)
             End If
         End If
 
@@ -664,7 +664,7 @@ Fehler:
                     e.KeyChar = e.KeyChar : Exit Sub
                 End If
             Else
-                If Limit = 1 And Len(eIn) > 1 Then e.KeyChar = Chr(0) : txtSB.Text = Mid(eIn, Limit + 1, Len(eIn - Limit))
+                If Limit = 1 And Len(eIn) > 1 Then e.KeyChar = Chr(0) : txtSB.Text = Mid(eIn, Limit + 1, Len(eIn) - Limit)
             End If
         End If
 
@@ -700,7 +700,7 @@ Fehler:
                     e.KeyChar = e.KeyChar : Exit Sub
                 End If
             Else
-                If Limit = 1 And Len(eIn) > 1 Then e.KeyChar = Chr(0) : txtSC.Text = Mid(eIn, Limit + 1, Len(eIn - Limit))
+                If Limit = 1 And Len(eIn) > 1 Then e.KeyChar = Chr(0) : txtSC.Text = Mid(eIn, Limit + 1, Len(eIn) - Limit)
             End If
         End If
 

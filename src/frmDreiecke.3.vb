@@ -42,7 +42,7 @@ Partial Public Class frmDreiecke
 			e.KeyChar = e.KeyChar
 		ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
 			e.KeyChar = Chr(0)
-			txtWA.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5 - iVar2)))
+			txtWA.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
 		End If
 		Exit Sub
 
@@ -57,10 +57,10 @@ Jump:
         Dim dVar1 As Double
         Dim iVar2 As Integer
 
-		' Empty or non-numeric text makes CDbl raise, which jumps to the end with no message. Only
-		' values of 180 or more warn, and the field gets focus back so the entry can be corrected.
+		' Empty or non-numeric text makes CDbl raise, which jumps to the end with no message. Values
+		' of 180 or more, or of 0 or less, warn, and the field gets focus back so the entry can be corrected.
 		dVar1 = CDbl(txtWA.Text)
-		If dVar1 >= 180 Then
+		If dVar1 >= 180 Or dVar1 <= 0 Then
             iVar2 = MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
 			txtWA.Focus()
 		End If
@@ -97,7 +97,7 @@ Jump:
 			e.KeyChar = e.KeyChar
 		ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
 			e.KeyChar = Chr(0)
-			txtWB.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5 - iVar2)))
+			txtWB.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
 		End If
 		Exit Sub
 
@@ -113,10 +113,10 @@ Jump:
         Dim dVar1 As Double
         Dim iVar2 As Integer
 
-		' An empty or non-numeric entry skips the check. At 180 or more the warning shows and
+		' An empty or non-numeric entry skips the check. At 180 or more, or at 0 or less, the warning shows and
 		' focus returns to angle B.
 		dVar1 = CDbl(txtWB.Text)
-		If dVar1 >= 180 Then
+		If dVar1 >= 180 Or dVar1 <= 0 Then
             iVar2 = MsgBox("Der Winkel B muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
 			txtWB.Focus()
 		End If
@@ -153,7 +153,7 @@ Jump:
 			e.KeyChar = e.KeyChar
 		ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
 			e.KeyChar = Chr(0)
-			txtWC.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5 - iVar2)))
+			txtWC.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
 		End If
 		Exit Sub
 
@@ -168,10 +168,10 @@ Jump:
         Dim dVar1 As Double
         Dim iVar2 As Integer
 
-		' An empty or non-numeric entry skips the check. At 180 or more the warning shows and
+		' An empty or non-numeric entry skips the check. At 180 or more, or at 0 or less, the warning shows and
 		' focus returns to angle C.
 		dVar1 = CDbl(txtWC.Text)
-		If dVar1 >= 180 Then
+		If dVar1 >= 180 Or dVar1 <= 0 Then
             iVar2 = MsgBox("Der Winkel C muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
 			txtWC.Focus()
 		End If
@@ -267,7 +267,7 @@ Jump:
 			e.KeyChar = e.KeyChar
 		ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
 			e.KeyChar = Chr(0)
-			txtShiftX.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5 - iVar2)))
+			txtShiftX.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
 		End If
 		Exit Sub
 Jump:
@@ -312,7 +312,7 @@ Jump:
             e.KeyChar = e.KeyChar
         ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
             e.KeyChar = Chr(0)
-            txtShiftY.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5 - iVar2)))
+            txtShiftY.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
         End If
         Exit Sub
 

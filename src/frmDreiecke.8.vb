@@ -956,6 +956,8 @@ Partial Public Class frmDreiecke
 		
 Skip_Drawing: 
 
+        If p IsNot Nothing Then p.Dispose()
+        If g2 IsNot Nothing Then g2.Dispose()
         ' Labels are hidden because their positions may belong to a half-finished drawing.
         lblA.Visible = False
         lblB.Visible = False
