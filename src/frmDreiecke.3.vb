@@ -58,7 +58,8 @@ Jump:
         Dim iVar2 As Integer
 
 		' Empty or non-numeric text makes CDbl raise, which jumps to the end with no message. Values
-		' of 180 or more, or of 0 or less, warn, and the field gets focus back so the entry can be corrected.
+		' of 180 or more, or of 0 or less, warn, and the field gets focus back so the entry can be
+		' corrected.
 		dVar1 = CDbl(txtWA.Text)
 		If dVar1 >= 180 Or dVar1 <= 0 Then
             iVar2 = MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
@@ -113,8 +114,8 @@ Jump:
         Dim dVar1 As Double
         Dim iVar2 As Integer
 
-		' An empty or non-numeric entry skips the check. At 180 or more, or at 0 or less, the warning shows and
-		' focus returns to angle B.
+		' An empty or non-numeric entry skips the check. At 180 or more, or at 0 or less, the
+		' warning shows and focus returns to angle B.
 		dVar1 = CDbl(txtWB.Text)
 		If dVar1 >= 180 Or dVar1 <= 0 Then
             iVar2 = MsgBox("Der Winkel B muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
@@ -168,8 +169,8 @@ Jump:
         Dim dVar1 As Double
         Dim iVar2 As Integer
 
-		' An empty or non-numeric entry skips the check. At 180 or more, or at 0 or less, the warning shows and
-		' focus returns to angle C.
+		' An empty or non-numeric entry skips the check. At 180 or more, or at 0 or less, the
+		' warning shows and focus returns to angle C.
 		dVar1 = CDbl(txtWC.Text)
 		If dVar1 >= 180 Or dVar1 <= 0 Then
             iVar2 = MsgBox("Der Winkel C muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")

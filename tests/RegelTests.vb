@@ -96,7 +96,7 @@ Public Class RegelTests
         Dim ohne = Bildpunkte(f)
         Dim breite = f.lblBG.Image.Width
         For Each paar In {Tuple.Create(f.txtSA, f.cbMSA), Tuple.Create(f.txtSB, f.cbMSB), Tuple.Create(f.txtSC, f.cbMSC)}
-            Dim seite = Lage(Enumerable.Range(0, ohne.Length).Where(Function(i) ohne(i) = paar.Item1.BackColor.ToArgb()), breite)
+            Dim seite = Lage(Enumerable.Range(0, ohne.Length).Where(Function(i) ohne(i) = paar.Item1.BackColor.ToArgb()).ToList(), breite)
             Ausloesen(paar.Item2, "OnClick")
             Dim mit = Bildpunkte(f)
             Dim punkte = Enumerable.Range(0, mit.Length).Where(Function(i) mit(i) <> ohne(i)).ToList()
