@@ -9,8 +9,8 @@ Partial Public Class frmDreiecke
 		' Any runtime error in this handler drops the key instead of showing an error. One example
 		' is a reply prefix that CInt cannot convert.
 		On Error GoTo Jump
-		Dim iVar1, iVar2 As Integer
-		Dim sVar4, sVar5 As String
+		Dim Taste, Limit As Integer
+		Dim Text, eIn As String
 		'------------------------------------
 		If cbWA.Checked = False Then
 			' The angle can only be typed while its checkbox is ticked; otherwise every key is
@@ -19,30 +19,30 @@ Partial Public Class frmDreiecke
 			Exit Sub
 		End If
 		'------------------------------------
-		iVar1 = Asc(e.KeyChar)
-		sVar4 = txtWA.Text
-		sVar5 = Tastatureingabe(iVar1, sVar4)
-		iVar2 = InStr(1, sVar5, "|", CompareMethod.Binary)
+		Taste = Asc(e.KeyChar)
+		Text = txtWA.Text
+		eIn = Tastatureingabe(Taste, Text)
+		Limit = InStr(1, eIn, "|", CompareMethod.Binary)
 
 		' The reply from Tastatureingabe is read by where "|" sits. A lone "|" drops the key.
 		' "code|" swaps the key for that character code, so "44|" passes a comma. "|text" drops
 		' the key and puts text in the field instead.
-		If sVar5 = "|" Then
+		If eIn = "|" Then
 			e.KeyChar = Chr(0)
-		ElseIf (iVar2 > 1) And Len(sVar5) = iVar2 Then
-			e.KeyChar = Chr(CInt(Mid(sVar5, 1, iVar2 - 1)))
+		ElseIf (Limit > 1) And Len(eIn) = Limit Then
+			e.KeyChar = Chr(CInt(Mid(eIn, 1, Limit - 1)))
 			' A comma typed into an empty field becomes "0," with the caret after it, so a decimal
 			' value never starts with a bare comma.
-			If e.KeyChar = "," And sVar4 = "" Then
+			If e.KeyChar = "," And Text = "" Then
 				txtWA.Text = "0,"
 				txtWA.Select(Len(txtWA.Text), 1)
 				e.KeyChar = Chr(0)
 				Exit Sub
 			End If
 			e.KeyChar = e.KeyChar
-		ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
+		ElseIf (Limit = 1) And Len(eIn) > 1 Then
 			e.KeyChar = Chr(0)
-			txtWA.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
+			txtWA.Text = Mid(eIn, Limit + 1, Len(eIn) - Limit)
 		End If
 		Exit Sub
 
@@ -54,15 +54,14 @@ Jump:
 	'##BK190306
 	Private Sub txtWA_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWA.LostFocus
         On Error GoTo Jump
-        Dim dVar1 As Double
-        Dim iVar2 As Integer
+        Dim dWinkel As Double
 
 		' Empty or non-numeric text makes CDbl raise, which jumps to the end with no message. Values
 		' of 180 or more, or of 0 or less, warn, and the field gets focus back so the entry can be
 		' corrected.
-		dVar1 = CDbl(txtWA.Text)
-		If dVar1 >= 180 Or dVar1 <= 0 Then
-            iVar2 = MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
+		dWinkel = CDbl(txtWA.Text)
+		If dWinkel >= 180 Or dWinkel <= 0 Then
+            MsgBox("Der Winkel A muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
 			txtWA.Focus()
 		End If
 Jump:
@@ -72,33 +71,33 @@ Jump:
 	Private Sub txtWB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWB.KeyPress
 		' This follows the same reply rules as angle A, gated by cbWB.
 		On Error GoTo Jump
-		Dim iVar1, iVar2 As Integer
-		Dim sVar4, sVar5 As String
+		Dim Taste, Limit As Integer
+		Dim Text, eIn As String
 		'------------------------------------
 		If cbWB.Checked = False Then
 			e.KeyChar = Chr(0)
 			Exit Sub
 		End If
 		'------------------------------------
-		iVar1 = Asc(e.KeyChar)
-		sVar4 = txtWB.Text
-		sVar5 = Tastatureingabe(iVar1, sVar4)
-		iVar2 = InStr(1, sVar5, "|", CompareMethod.Binary)
+		Taste = Asc(e.KeyChar)
+		Text = txtWB.Text
+		eIn = Tastatureingabe(Taste, Text)
+		Limit = InStr(1, eIn, "|", CompareMethod.Binary)
 
-		If sVar5 = "|" Then
+		If eIn = "|" Then
 			e.KeyChar = Chr(0)
-		ElseIf (iVar2 > 1) And Len(sVar5) = iVar2 Then
-			e.KeyChar = Chr(CInt(Mid(sVar5, 1, iVar2 - 1)))
-			If e.KeyChar = "," And sVar4 = "" Then
+		ElseIf (Limit > 1) And Len(eIn) = Limit Then
+			e.KeyChar = Chr(CInt(Mid(eIn, 1, Limit - 1)))
+			If e.KeyChar = "," And Text = "" Then
 				txtWB.Text = "0,"
 				txtWB.Select(Len(txtWB.Text), 1)
 				e.KeyChar = Chr(0)
 				Exit Sub
 			End If
 			e.KeyChar = e.KeyChar
-		ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
+		ElseIf (Limit = 1) And Len(eIn) > 1 Then
 			e.KeyChar = Chr(0)
-			txtWB.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
+			txtWB.Text = Mid(eIn, Limit + 1, Len(eIn) - Limit)
 		End If
 		Exit Sub
 
@@ -111,14 +110,13 @@ Jump:
 	'##BK190306
 	Private Sub txtWB_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWB.LostFocus
         On Error GoTo Jump
-        Dim dVar1 As Double
-        Dim iVar2 As Integer
+        Dim dWinkel As Double
 
 		' An empty or non-numeric entry skips the check. At 180 or more, or at 0 or less, the
 		' warning shows and focus returns to angle B.
-		dVar1 = CDbl(txtWB.Text)
-		If dVar1 >= 180 Or dVar1 <= 0 Then
-            iVar2 = MsgBox("Der Winkel B muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
+		dWinkel = CDbl(txtWB.Text)
+		If dWinkel >= 180 Or dWinkel <= 0 Then
+            MsgBox("Der Winkel B muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
 			txtWB.Focus()
 		End If
 Jump:
@@ -128,33 +126,33 @@ Jump:
 	Private Sub txtWC_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtWC.KeyPress
 		' This follows the same reply rules as angle A, gated by cbWC.
 		On Error GoTo Jump
-		Dim iVar1, iVar2 As Integer
-		Dim sVar4, sVar5 As String
+		Dim Taste, Limit As Integer
+		Dim Text, eIn As String
 		'------------------------------------
 		If cbWC.Checked = False Then
 			e.KeyChar = Chr(0)
 			Exit Sub
 		End If
 		'------------------------------------
-		iVar1 = Asc(e.KeyChar)
-		sVar4 = txtWC.Text
-		sVar5 = Tastatureingabe(iVar1, sVar4)
-		iVar2 = InStr(1, sVar5, "|", CompareMethod.Binary)
+		Taste = Asc(e.KeyChar)
+		Text = txtWC.Text
+		eIn = Tastatureingabe(Taste, Text)
+		Limit = InStr(1, eIn, "|", CompareMethod.Binary)
 
-		If sVar5 = "|" Then
+		If eIn = "|" Then
 			e.KeyChar = Chr(0)
-		ElseIf (iVar2 > 1) And Len(sVar5) = iVar2 Then
-			e.KeyChar = Chr(CInt(Mid(sVar5, 1, iVar2 - 1)))
-			If e.KeyChar = "," And sVar4 = "" Then
+		ElseIf (Limit > 1) And Len(eIn) = Limit Then
+			e.KeyChar = Chr(CInt(Mid(eIn, 1, Limit - 1)))
+			If e.KeyChar = "," And Text = "" Then
 				txtWC.Text = "0,"
 				txtWC.Select(Len(txtWC.Text), 1)
 				e.KeyChar = Chr(0)
 				Exit Sub
 			End If
 			e.KeyChar = e.KeyChar
-		ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
+		ElseIf (Limit = 1) And Len(eIn) > 1 Then
 			e.KeyChar = Chr(0)
-			txtWC.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
+			txtWC.Text = Mid(eIn, Limit + 1, Len(eIn) - Limit)
 		End If
 		Exit Sub
 
@@ -166,14 +164,13 @@ Jump:
 	'##BK190306
 	Private Sub txtWC_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWC.LostFocus
         On Error GoTo Jump
-        Dim dVar1 As Double
-        Dim iVar2 As Integer
+        Dim dWinkel As Double
 
 		' An empty or non-numeric entry skips the check. At 180 or more, or at 0 or less, the
 		' warning shows and focus returns to angle C.
-		dVar1 = CDbl(txtWC.Text)
-		If dVar1 >= 180 Or dVar1 <= 0 Then
-            iVar2 = MsgBox("Der Winkel C muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
+		dWinkel = CDbl(txtWC.Text)
+		If dWinkel >= 180 Or dWinkel <= 0 Then
+            MsgBox("Der Winkel C muß kleiner 180° und größer als 0°  sein, " & vbCrLf & "damit ein Dreieck konstruierbar wird.", MsgBoxStyle.Critical, "Fehler")
 			txtWC.Focus()
 		End If
 Jump:
@@ -233,10 +230,10 @@ Jump:
 		e.KeyChar = Chr(0)
 	End Sub
 
-	Private Sub txtSchiftX_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtShiftX.KeyPress
+	Private Sub txtShiftX_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtShiftX.KeyPress
         On Error GoTo Jump
-        Dim iVar1, iVar2 As Integer
-		Dim sVar4, sVar5 As String
+        Dim Taste, Limit As Integer
+		Dim Text, eIn As String
 		'------------------------------------
         If e.KeyChar = "," Or e.KeyChar = "." Then          ' BK200306
             e.KeyChar = Chr(0)
@@ -251,24 +248,24 @@ Jump:
             e.KeyChar = Chr(0)
             Exit Sub
         End If
-		iVar1 = Asc(e.KeyChar)
-		sVar4 = txtShiftX.Text
-		sVar5 = Tastatureingabe(iVar1, sVar4)
-		iVar2 = InStr(1, sVar5, "|", CompareMethod.Binary)
-		If sVar5 = "|" Then
+		Taste = Asc(e.KeyChar)
+		Text = txtShiftX.Text
+		eIn = Tastatureingabe(Taste, Text)
+		Limit = InStr(1, eIn, "|", CompareMethod.Binary)
+		If eIn = "|" Then
 			e.KeyChar = Chr(0)
-		ElseIf (iVar2 > 1) And Len(sVar5) = iVar2 Then
-			e.KeyChar = Chr(CInt(Mid(sVar5, 1, iVar2 - 1)))
-			If e.KeyChar = "," And sVar4 = "" Then
+		ElseIf (Limit > 1) And Len(eIn) = Limit Then
+			e.KeyChar = Chr(CInt(Mid(eIn, 1, Limit - 1)))
+			If e.KeyChar = "," And Text = "" Then
 				txtShiftX.Text = "0,"
 				txtShiftX.Select(Len(txtShiftX.Text), 1)
 				e.KeyChar = Chr(0)
 				Exit Sub
 			End If
 			e.KeyChar = e.KeyChar
-		ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
+		ElseIf (Limit = 1) And Len(eIn) > 1 Then
 			e.KeyChar = Chr(0)
-			txtShiftX.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
+			txtShiftX.Text = Mid(eIn, Limit + 1, Len(eIn) - Limit)
 		End If
 		Exit Sub
 Jump:
@@ -280,10 +277,10 @@ Jump:
     ''' The Y offset follows the same rules as X: no decimal separator, at most one minus, and all
     ''' other keys go through Tastatureingabe.
     ''' </summary>
-    Private Sub txtSchiftY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtShiftY.KeyPress
+    Private Sub txtShiftY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtShiftY.KeyPress
         On Error GoTo Jump                                                  ' BK200306
-        Dim iVar1, iVar2 As Integer
-        Dim sVar4, sVar5 As String
+        Dim Taste, Limit As Integer
+        Dim Text, eIn As String
 
         If e.KeyChar = "," Or e.KeyChar = "." Then          ' BK200306
             e.KeyChar = Chr(0)
@@ -296,24 +293,24 @@ Jump:
             Exit Sub
         End If
         ' ..................................................................
-        iVar1 = Asc(e.KeyChar)
-        sVar4 = txtShiftY.Text
-        sVar5 = Tastatureingabe(iVar1, sVar4)
-        iVar2 = InStr(1, sVar5, "|", CompareMethod.Binary)
-        If sVar5 = "|" Then
+        Taste = Asc(e.KeyChar)
+        Text = txtShiftY.Text
+        eIn = Tastatureingabe(Taste, Text)
+        Limit = InStr(1, eIn, "|", CompareMethod.Binary)
+        If eIn = "|" Then
             e.KeyChar = Chr(0)
-        ElseIf (iVar2 > 1) And Len(sVar5) = iVar2 Then
-            e.KeyChar = Chr(CInt(Mid(sVar5, 1, iVar2 - 1)))
-            If e.KeyChar = "," And sVar4 = "" Then
+        ElseIf (Limit > 1) And Len(eIn) = Limit Then
+            e.KeyChar = Chr(CInt(Mid(eIn, 1, Limit - 1)))
+            If e.KeyChar = "," And Text = "" Then
                 txtShiftY.Text = "0,"
                 txtShiftY.Select(Len(txtShiftY.Text), 1)
                 e.KeyChar = Chr(0)
                 Exit Sub
             End If
             e.KeyChar = e.KeyChar
-        ElseIf (iVar2 = 1) And Len(sVar5) > 1 Then
+        ElseIf (Limit = 1) And Len(eIn) > 1 Then
             e.KeyChar = Chr(0)
-            txtShiftY.Text = Mid(sVar5, iVar2 + 1, CInt(Len(sVar5) - iVar2))
+            txtShiftY.Text = Mid(eIn, Limit + 1, Len(eIn) - Limit)
         End If
         Exit Sub
 
