@@ -119,10 +119,10 @@ Partial Public Class frmColor
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub lb7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lb7.Click
-        ' The colour is read from lb7 itself, not sender, so the Handles clause and this line must
+    Private Sub lbl7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbl7.Click
+        ' The colour is read from lbl7 itself, not sender, so the Handles clause and this line must
         ' name the same label.
-        colNew = lb7.BackColor
+        colNew = lbl7.BackColor
         '' in Label darstellen
         Me.lblNew.BackColor = colNew
         '' in Label Namen darstellen

@@ -294,7 +294,7 @@ Partial Class frmColor
         Me.btCancel = New System.Windows.Forms.Button()
         Me.Label283 = New System.Windows.Forms.Label()
         Me.lblReg = New System.Windows.Forms.Label()
-        Me.lb7 = New System.Windows.Forms.Label()
+        Me.lbl7 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'lbl1
@@ -2880,14 +2880,14 @@ Partial Class frmColor
         Me.lblReg.TabIndex = 286
         Me.lblReg.Text = " ©  SELVIRIO  2017"
         '
-        'lb7
+        'lbl7
         '
-        Me.lb7.BackColor = System.Drawing.Color.LightGray
-        Me.lb7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lb7.Location = New System.Drawing.Point(6, 114)
-        Me.lb7.Name = "lb7"
-        Me.lb7.Size = New System.Drawing.Size(50, 15)
-        Me.lb7.TabIndex = 287
+        Me.lbl7.BackColor = System.Drawing.Color.LightGray
+        Me.lbl7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lbl7.Location = New System.Drawing.Point(6, 114)
+        Me.lbl7.Name = "lbl7"
+        Me.lbl7.Size = New System.Drawing.Size(50, 15)
+        Me.lbl7.TabIndex = 287
         '
         'frmColor
         '
@@ -2896,7 +2896,7 @@ Partial Class frmColor
         Me.BackColor = System.Drawing.SystemColors.ControlLight
         Me.ClientSize = New System.Drawing.Size(671, 493)
         Me.ControlBox = False
-        Me.Controls.Add(Me.lb7)
+        Me.Controls.Add(Me.lbl7)
         Me.Controls.Add(Me.Label283)
         Me.Controls.Add(Me.btCancel)
         Me.Controls.Add(Me.btOK)

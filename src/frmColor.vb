@@ -104,12 +104,6 @@ Partial Public Class frmColor
     Friend WithEvents btCancel As System.Windows.Forms.Button
     Friend WithEvents Label283 As System.Windows.Forms.Label
     Friend WithEvents lblReg As System.Windows.Forms.Label
-    ''' <summary>
-    ''' lb7 is a separate field from lbl7 and sits outside the lbl numbering. The two names differ
-    ''' by one letter, so a reference or Handles clause written with the wrong one still compiles
-    ''' and acts on the other control.
-    ''' </summary>
-    Friend WithEvents lb7 As System.Windows.Forms.Label
 
     ''' <summary>
     ''' colNew is a public field of the Color structure, so reading it gives the caller a copy, and
