@@ -6,7 +6,7 @@ Partial Public Class frmColor
 	
 	''' <summary>
 	''' frmColor holds one chosen colour and writes it into the main window's controls picked by
-	''' bolColor. Every swatch handler from lbl58 to lbl140 repeats the same steps with its own
+	''' iColor. Every swatch handler from lbl58 to lbl140 repeats the same steps with its own
 	''' label's BackColor. The colour set on each swatch label is therefore exactly the choice
 	''' offered, and a new swatch needs its own handler of this shape.
 	''' </summary>
@@ -774,26 +774,26 @@ Partial Public Class frmColor
         ' main window rather than painting it a fixed colour. OK does the same before applying
         ' anything.
         frmDreiecke.lblNewColor.BackColor = Nothing
-		' Cancel clears bolColor too, so both ways out of the dialog leave it at 0.
-		bolColor = 0
+		' Cancel clears iColor too, so both ways out of the dialog leave it at 0.
+		iColor = 0
 		Me.Close()
 		
 	End Sub
 	
 	''' <summary>
-	''' Applies the previewed colour to the main window according to bolColor. The colour is read
+	''' Applies the previewed colour to the main window according to iColor. The colour is read
 	''' from lblNew.BackColor, not from colNew, so whatever the preview label shows is what gets
 	''' applied. That includes the colour it was seeded with on load if no swatch was clicked.
 	''' </summary>
 	Private Sub btOK_Click( eventSender As System.Object,  eventArgs As System.EventArgs) Handles btOK.Click
-		' Cleared before the Select, so it also happens when bolColor matches no case.
+		' Cleared before the Select, so it also happens when iColor matches no case.
 		frmDreiecke.lblNewColor.BackColor = Nothing
 		Dim a As Integer
 		
 		' Codes 1 to 17 each name a target, and there is no Case Else. For 0 or any other value
-		' nothing is recoloured, yet the method still resets bolColor, enables the timer and
-		' closes. The caller has to set bolColor before this dialog is confirmed.
-		Select Case bolColor
+		' nothing is recoloured, yet the method still resets iColor, enables the timer and
+		' closes. The caller has to set iColor before this dialog is confirmed.
+		Select Case iColor
 			Case 1
 				' Codes 1 to 3 each colour a single side field.
 				frmDreiecke.txtSA.BackColor = lblNew.BackColor
@@ -872,9 +872,9 @@ Partial Public Class frmColor
 				frmDreiecke.lblC.ForeColor = lblNew.BackColor
 		End Select
 		
-		' Reset so the next opening starts with no target. If a caller did not set bolColor again,
+		' Reset so the next opening starts with no target. If a caller did not set iColor again,
 		' a leftover code would otherwise recolour the previous target.
-		bolColor = 0
+		iColor = 0
 		' The main window's timer is switched on only here. Cancel closes without touching it, so
 		' a cancelled dialog leaves the timer in whatever state it had.
 		frmDreiecke.Timer.Enabled = True

@@ -22,14 +22,14 @@ Partial Public Class frmDreiecke
 #Region "Eigene Farbe"
     ''' <summary>
     ''' Every handler below keeps the same order: copy the element's current colour into
-    ''' lblNewColor, set bolColor to that element's code, show frmColor, then pass it the starting
+    ''' lblNewColor, set iColor to that element's code, show frmColor, then pass it the starting
     ''' colour.
     ''' </summary>
     Private Sub txtSA_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSA.DoubleClick
         lblNewColor.BackColor = txtSA.BackColor
         ' Codes 1 to 17 each stand for exactly one element. A new element needs an unused number,
         ' and a reused number would recolour the wrong element.
-        bolColor = 1
+        iColor = 1
         frmColor.Show()
         ' This assignment comes after Show, so it replaces any colour lblNew holds when the picker
         ' opens.
@@ -37,79 +37,79 @@ Partial Public Class frmDreiecke
     End Sub
     Private Sub txtSB_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSB.DoubleClick
         lblNewColor.BackColor = txtSB.BackColor
-        bolColor = 2
+        iColor = 2
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtSC_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSC.DoubleClick
         lblNewColor.BackColor = txtSC.BackColor
-        bolColor = 3
+        iColor = 3
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtHA_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHA.DoubleClick
         lblNewColor.BackColor = txtHA.BackColor
-        bolColor = 4
+        iColor = 4
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtHB_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHB.DoubleClick
         lblNewColor.BackColor = txtHB.BackColor
-        bolColor = 5
+        iColor = 5
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtHC_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHC.DoubleClick
         lblNewColor.BackColor = txtHC.BackColor
-        bolColor = 6
+        iColor = 6
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtRU_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRU.DoubleClick
         lblNewColor.BackColor = txtRU.BackColor
-        bolColor = 7
+        iColor = 7
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtRI_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRI.DoubleClick
         lblNewColor.BackColor = txtRI.BackColor
-        bolColor = 8
+        iColor = 8
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtWHA_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWHA.DoubleClick
         lblNewColor.BackColor = txtWHA.BackColor
-        bolColor = 9
+        iColor = 9
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtWHB_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWHB.DoubleClick
         lblNewColor.BackColor = txtWHB.BackColor
-        bolColor = 10
+        iColor = 10
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtWHC_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWHC.DoubleClick
         lblNewColor.BackColor = txtWHC.BackColor
-        bolColor = 11
+        iColor = 11
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtSHA_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSHA.DoubleClick
         lblNewColor.BackColor = txtSHA.BackColor
-        bolColor = 12
+        iColor = 12
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtSHB_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSHB.DoubleClick
         lblNewColor.BackColor = txtSHB.BackColor
-        bolColor = 13
+        iColor = 13
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
     Private Sub txtSHC_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSHC.DoubleClick
         lblNewColor.BackColor = txtSHC.BackColor
-        bolColor = 14
+        iColor = 14
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
@@ -119,7 +119,7 @@ Partial Public Class frmDreiecke
     ''' </summary>
     Private Sub lblColMS_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblColMS.DoubleClick
         lblNewColor.BackColor = cbMSA.BackColor
-        bolColor = 15
+        iColor = 15
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
@@ -127,7 +127,7 @@ Partial Public Class frmDreiecke
         ' lblBG is a PictureBox, and its BackColor is the background colour the picker starts
         ' from.
         lblNewColor.BackColor = lblBG.BackColor
-        bolColor = 16
+        iColor = 16
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub
@@ -135,7 +135,7 @@ Partial Public Class frmDreiecke
         ' The text colour is read from lblA's ForeColor, but it still travels through
         ' lblNewColor.BackColor like every other code.
         lblNewColor.BackColor = lblA.ForeColor
-        bolColor = 17
+        iColor = 17
         frmColor.Show()
         frmColor.lblNew.BackColor = lblNewColor.BackColor
     End Sub

@@ -6,7 +6,7 @@ Module modDreiecke
     ''' <summary>
     ''' Code 1 to 17 of the element whose colour frmColor sets on OK; 0 when none is chosen.
     ''' </summary>
-    Public bolColor As Integer
+    Public iColor As Integer
 
     ''' <summary>
     ''' Line break inside the message texts.
